@@ -57,6 +57,7 @@ Partial Public Class DrvIdListview
     ''' </summary>
     Public Lid() As System.Windows.Forms.Label
     Public Lidc() As System.Windows.Forms.Label
+    Public LidL() As System.Windows.Forms.Label
 #End Region
 
 
@@ -65,7 +66,7 @@ Partial Public Class DrvIdListview
 #Region " Create items* "
 
     Public Sub DrvIdListview_Load( _
-    ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         DrvIdArr()
 

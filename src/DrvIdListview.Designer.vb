@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DrvIdListview
 	Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナで生成されたコード "

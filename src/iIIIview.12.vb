@@ -360,9 +360,11 @@ Partial Public Class iIIIview
 
             If COMbox.Items.Count - 1 >= My.Settings.COM_setting Then
                 ' The stored COM index is used only when it lies within the current list;
-                ' otherwise the first port is chosen. A saved -1 restores as no selection.
+                ' otherwise the first port is chosen, if there is one. A saved -1 restores as no
+                ' selection.
                 COMbox.SelectedIndex = My.Settings.COM_setting
-            Else : COMbox.SelectedIndex = 0
+            ElseIf COMbox.Items.Count > 0 Then
+                COMbox.SelectedIndex = 0
             End If
             Tid(0).Text = My.Settings.ID0
             Tid(1).Text = My.Settings.ID1
