@@ -1,0 +1,74 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub LoadFillsTheControlArraysAndSelectors()
+        Ui.Run(Sub()
+                   Dim form = Ui.Main
+                   Assert.Equal(16, form.CsvCmd.Length)
+                   Assert.Equal(16, form.CSel_P.Length)
+                   Assert.Equal(3, form.CSel_P(0).Items.Count)
+                   Assert.Equal(2, form.CSel_P(15).Items.Count)
+                   ' The boxes without an _LMain_P_n label pair with the ID labels beside them.
+                   Assert.Equal(form.TMain_P.Length, form.LMain_P.Length)
+                   Assert.Same(form._LSel_P_3, form.LMain_P(5))
+                   Assert.Same(form._Tdemo_S2_7, form.Tdemo_S2(6))
+                   Assert.Equal(form.Ldemo_S2.Length, form.Tdemo_S2.Length)
+                   Assert.Contains("ver 3.1.1", form.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TabPagesThreeAndFourAreHiddenAndComeBackInTheirPlaces()
+        Ui.Run(Sub()
+                   Dim form = Ui.Main
+                   Dim shown = form.TabPage.TabPages.Count
+                   Assert.False(form.TabPage.TabPages.Contains(form.Communication))
+                   Assert.False(form.TabPage.TabPages.Contains(form.Designer))
+                   form._tabPageManager.ChangeTabPageVisible(4, True)
+                   form._tabPageManager.ChangeTabPageVisible(3, True)
+                   Assert.Equal(shown + 2, form.TabPage.TabPages.Count)
+                   Assert.Equal(3, form.TabPage.TabPages.IndexOf(form.Communication))
+                   Assert.Equal(4, form.TabPage.TabPages.IndexOf(form.Designer))
+                   form._tabPageManager.ChangeTabPageVisible(3, False)
+                   form._tabPageManager.ChangeTabPageVisible(4, False)
+                   Assert.Equal(shown, form.TabPage.TabPages.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PortSearchWithNoPortSaysNoPort()
+        Ui.Run(Sub()
+                   Dim form = Ui.Main
+                   Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "noports")).FullName
+                   Dim before = Environment.CurrentDirectory
+                   Environment.CurrentDirectory = folder
+                   Try
+                       form.PortOpen.PerformClick()
+                   Finally
+                       Environment.CurrentDirectory = before
+                   End Try
+                   Assert.Equal(0, form.COMbox.Items.Count)
+                   Assert.Equal("No Port.", form.Message.Text)
+                   Assert.Equal(Color.Red, form.COMbox.BackColor)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IdButtonOpensTheIdListForItsRow()
+        Ui.Run(Sub()
+                   Dim form = Ui.Main
+                   form.TabPage.SelectedIndex = 1
+                   form.Bid(2).PerformClick()
+                   Dim list = Global.gallaLix.My.MyProject.Forms.DrvIdListview
+                   Try
+                       Assert.True(list.Visible)
+                       Assert.Equal(2, galneRaData.Selectline)
+                       Assert.Equal(143, list.Lid.Length)
+                       Assert.Equal(143, list.Lidc.Length)
+                   Finally
+                       list.Close()
+                       form.TabPage.SelectedIndex = 0
+                   End Try
+               End Sub)
+    End Sub
+End Class
