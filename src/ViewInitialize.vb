@@ -155,11 +155,11 @@ Friend Class ViewInitialize
             Next
             iIIIview.CAlarmMask(0).Text = itemA2 & itemA4
             For I2 = 1 To 9
-                ' CByte throws on text that is not numeric or lies outside 0 to 255, which ends
-                ' the fill. Alarms 8 and 9 are loaded, but only 1 to 7 get a mask box; box 0 is
-                ' the step-out mask.
-                galneRaData.AlarmList(I2).Code = CByte(itempdata(24 + 2 * I2 + I1))
-                galneRaData.AlarmList(I2).Msg = itempdata(25 + 2 * I2 + I1)
+                ' The code/message pairs follow the six I/O rows of ViewInit2. CByte throws on
+                ' text that is not numeric or lies outside 0 to 255, which ends the fill. Alarms 8
+                ' and 9 are loaded, but only 1 to 7 get a mask box; box 0 is the step-out mask.
+                galneRaData.AlarmList(I2).Code = CByte(itempdata2(24 + 2 * I2 + I1))
+                galneRaData.AlarmList(I2).Msg = itempdata2(25 + 2 * I2 + I1)
                 If I2 <= 7 Then
                     iIIIview.CAlarmMask(I2).Text = galneRaData.AlarmList(I2).Msg & itemA4
                 End If

@@ -7,7 +7,7 @@ Public Class StartTests
                    Assert.Equal(16, form.CsvCmd.Length)
                    Assert.Equal(16, form.CSel_P.Length)
                    Assert.Equal(3, form.CSel_P(0).Items.Count)
-                   Assert.Equal(2, form.CSel_P(15).Items.Count)
+                   Assert.Equal(3, form.CSel_P(9).Items.Count)
                    ' The boxes without an _LMain_P_n label pair with the ID labels beside them.
                    Assert.Equal(form.TMain_P.Length, form.LMain_P.Length)
                    Assert.Same(form._LSel_P_3, form.LMain_P(5))
