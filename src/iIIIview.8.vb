@@ -136,7 +136,6 @@ Partial Public Class iIIIview
             ' Settings are saved before the restart so the new instance starts from the stored
             ' values.
             My.Settings.Save()
-            Application.Restart()
 
             ' This flips the language flag, where True means Japanese, as read in iIIIview_Load.
             If My.Settings.Lang_setting = True Then
@@ -154,6 +153,8 @@ Partial Public Class iIIIview
             Call SettingArray()
 
             My.Settings.Save()
+            ' The restart comes once the other language is saved, so the new instance starts in it.
+            Application.Restart()
 
         End If
 
