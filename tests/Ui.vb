@@ -8,6 +8,8 @@ Friend NotInheritable Class Ui
     Private Shared ReadOnly _invoker As Control = Start()
 
     Private Shared Function Start() As Control
+        ' The runner works in the tests' own folder; the ports are in the one tests/run made.
+        Environment.CurrentDirectory = Environment.GetEnvironmentVariable("PORTS_FOLDER")
         Dim invoker As Control = Nothing
         Dim ready As New ManualResetEvent(False)
         Dim loopThread As New Thread(Sub()
@@ -36,12 +38,25 @@ Friend NotInheritable Class Ui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>The program's main form, shown (and so loaded) once; call only inside Run.</summary>
+    ''' <summary>
+    ''' The program's main form, shown (and so loaded) once, with DataReceived raised on its
+    ''' DataAccess port as the launcher does; call only inside Run.
+    ''' </summary>
     Public Shared ReadOnly Property Main As iIIIview
         Get
             Dim form As iIIIview = Global.gallaLix.My.MyProject.Forms.iIIIview
-            If Not form.Visible Then form.Show()
+            If Not form.Visible Then
+                Global.Launcher.Launcher.StartRaising(Access.SerialPort1)
+                form.Show()
+            End If
             Return form
+        End Get
+    End Property
+
+    ''' <summary>The program's DataAccess, as the main form reaches it.</summary>
+    Public Shared ReadOnly Property Access As DataAccess
+        Get
+            Return Global.gallaLix.My.MyProject.Forms.DataAccess
         End Get
     End Property
 End Class
