@@ -1,18 +1,12 @@
 ''' <summary>Connect, the live monitor and the servo command buttons, against the drive stand-in.</summary>
 Public Class MonitorTests
 
-    Private Shared Sub TickFullCycles(ByVal form As iIIIview)
-        For i = 1 To 6
-            form.TicTimer_Tick(form.TicTimer, EventArgs.Empty)
-        Next
-    End Sub
-
     <Fact>
     Public Sub ConnectReadsTheDriverTypeAndDisconnectResetsTheIndicators()
         Ui.Online(Sub(form)
                       Ui.Store(&H36, &H67)
                       Ui.Store(100, 1)
-                      TickFullCycles(form)
+                      Ui.Poll(form)
                       Assert.Equal(Color.GreenYellow, form.LStatus(0).BackColor)
                       form.ComButtun1.Checked = False
                       Assert.Equal(Color.LightSteelBlue, form.LStatus(0).BackColor)
@@ -35,7 +29,7 @@ Public Class MonitorTests
                       Ui.Store(120, 1234)
                       Ui.Store(111, 245)
                       Ui.Store(0, 1)
-                      TickFullCycles(form)
+                      Ui.Poll(form)
                       Try
                           ' Status bits 0, 3 and 15: green for bit 0, red for 3 and 15.
                           Assert.Equal(Color.GreenYellow, form.LStatus(0).BackColor)
@@ -71,7 +65,7 @@ Public Class MonitorTests
                       Ui.Store(32, 21)
                       Ui.Store(7, 3101)
                       form.ParamTab.SelectedTab = form.Orign
-                      TickFullCycles(form)
+                      Ui.Poll(form)
                       Try
                           ' 21: stop bits 1 (units), parity 2 (tens), so length 9.
                           Assert.Equal(1, form.CSel_P(3).SelectedIndex)

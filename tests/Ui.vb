@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports System.Threading
 
+' The tests share the program's one main form on one UI thread: one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs test bodies on one long-lived STA thread with a message loop, as the program runs on its
 ''' main thread: My.Forms default instances are per thread, so every test reaches the same main form.
@@ -129,6 +132,13 @@ Friend NotInheritable Class Ui
                     form.ComButtun1.Checked = False
                 End Try
             End Sub)
+    End Sub
+
+    ''' <summary>Runs two full cycles of the live monitor's three phases.</summary>
+    Public Shared Sub Poll(ByVal form As iIIIview)
+        For i = 1 To 6
+            form.TicTimer_Tick(form.TicTimer, EventArgs.Empty)
+        Next
     End Sub
 
     ''' <summary>Writes value to the drive's id, through the program's DataSet.</summary>
