@@ -71,4 +71,39 @@ Public Class StartTests
                    End Try
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub HiddenCommandsInTheMessageBox()
+        Ui.Run(Sub()
+                   Dim form = Ui.Main
+                   Dim pages = form.TabPage.TabPages.Count
+                   Ui.Type(form.Message, "tse", ChrW(13))
+                   Assert.Equal(pages, form.TabPage.TabPages.Count)
+                   Ui.Type(form.Message, "time", ChrW(13))
+                   Assert.True(IsNumeric(form.Message.Text))
+                   Dim said = Ui.Answering(DialogResult.OK, Sub() Ui.Type(form.Message, "hello", ChrW(13)))
+                   Assert.Equal({"Don't enter here."}, said)
+                   Assert.Equal("", form.Message.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingSavesThePortAndDebugIdsAndTheNextStartRestoresThem()
+        Ui.Run(Sub()
+                   Dim form = Ui.Main
+                   form.PortOpen.PerformClick()
+                   form.COMbox.SelectedItem = "COM2"
+                   form.Tid(2).Text = "44"
+                   form.Close()
+                   Dim restarted = Ui.Main
+                   Try
+                       Assert.NotSame(form, restarted)
+                       Assert.Equal("44", restarted.Tid(2).Text)
+                       Assert.Equal("COM2", restarted.COMbox.Text)
+                   Finally
+                       restarted.Tid(2).Text = ""
+                       restarted.COMbox.SelectedIndex = 0
+                   End Try
+               End Sub)
+    End Sub
 End Class
