@@ -48,13 +48,24 @@ Public Class LinkTests
     End Sub
 
     <Fact>
-    Public Sub WithNoDriveAnsweringTheHandshakeFailsAndReadsGiveUp()
+    Public Sub WithNoDriveOrNoPortTheHandshakeFailsAndReadsGiveUp()
         Ui.Run(Sub()
                    Dim form = Ui.Main
                    Connect(form, "COM2")
                    Assert.False(form.ComButtun1.Checked)
                    Assert.Equal("ComOpen Time out.", form.Message.Text)
                    Assert.False(Ui.Access.SerialPort1.IsOpen)
+
+                   ' A listed port that is gone by then.
+                   Dim before = Environment.CurrentDirectory
+                   Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "noports")).FullName
+                   Try
+                       Dim said = Ui.Answering(DialogResult.OK, Sub() form.ComButtun1.Checked = True)
+                       Assert.Equal({"No port." & vbCrLf & "Prease check the port."}, said)
+                   Finally
+                       Environment.CurrentDirectory = before
+                   End Try
+                   Assert.False(form.ComButtun1.Checked)
 
                    Ui.Access.SerialPort1.PortName = "COM2"
                    Ui.Access.SerialPort1.Open()
