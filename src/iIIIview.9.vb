@@ -153,7 +153,9 @@ Partial Public Class iIIIview
 
     Public Sub RCOM_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Selectline = CtrlArr.GetIndex(sender, RCOM)
+        ' A local: the monitor clicks these buttons every cycle, and the shared Selectline keeps the
+        ' debug row that an open ID list fills.
+        Dim Selectline As Integer = CtrlArr.GetIndex(sender, RCOM)
 
         ' Only the selected radio button keeps the highlight; a third selection (index 2) changes
         ' colours but writes no control mode.

@@ -51,6 +51,8 @@ Public Class DebugTabTests
                       form.TabPage.SelectedIndex = 1
                       Try
                           form.Bid(3).PerformClick()
+                          ' The monitor goes on while the list is open.
+                          Ui.Poll(form)
                           Dim list = Global.gallaLix.My.MyProject.Forms.DrvIdListview
                           Assert.Equal("1002", list.Lid(133).Text)
                           Ui.Raise(list.Lidc(133), "Click", EventArgs.Empty)
