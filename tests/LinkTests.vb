@@ -33,18 +33,12 @@ Public Class LinkTests
 
     <Fact>
     Public Sub ValuesReadBackWithTheirSign()
-        Ui.Run(Sub()
-                   Dim form = Ui.Main
-                   Connect(form)
-                   Try
-                       For Each written In {New With {.Id = 19, .Value = 1234}, New With {.Id = 19, .Value = -2}, New With {.Id = 1001, .Value = -70000}, New With {.Id = 1001, .Value = 70000}}
-                           Ui.Access.DataSet(galneRaData.AxisNo, written.Id, CStr(written.Value))
-                           Assert.Equal(written.Value, Ui.Access.DataGet(galneRaData.AxisNo, written.Id))
-                       Next
-                   Finally
-                       form.ComButtun1.Checked = False
-                   End Try
-               End Sub)
+        Ui.Online(Sub(form)
+                      For Each written In {New With {.Id = 19, .Value = 1234}, New With {.Id = 19, .Value = -2}, New With {.Id = 1001, .Value = -70000}, New With {.Id = 1001, .Value = 70000}}
+                          Ui.Store(written.Id, written.Value)
+                          Assert.Equal(written.Value, Ui.Held(written.Id))
+                      Next
+                  End Sub)
     End Sub
 
     <Fact>
@@ -57,14 +51,8 @@ Public Class LinkTests
                    Assert.False(Ui.Access.SerialPort1.IsOpen)
 
                    ' A listed port that is gone by then.
-                   Dim before = Environment.CurrentDirectory
-                   Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "noports")).FullName
-                   Try
-                       Dim said = Ui.Answering(DialogResult.OK, Sub() form.ComButtun1.Checked = True)
-                       Assert.Equal({"No port." & vbCrLf & "Prease check the port."}, said)
-                   Finally
-                       Environment.CurrentDirectory = before
-                   End Try
+                   Dim said = Ui.Answering(DialogResult.OK, Sub() Ui.WithoutPorts(Sub() form.ComButtun1.Checked = True))
+                   Assert.Equal({"No port." & vbCrLf & "Prease check the port."}, said)
                    Assert.False(form.ComButtun1.Checked)
 
                    Ui.Access.SerialPort1.PortName = "COM2"

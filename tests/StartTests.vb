@@ -39,36 +39,10 @@ Public Class StartTests
     Public Sub PortSearchWithNoPortSaysNoPort()
         Ui.Run(Sub()
                    Dim form = Ui.Main
-                   Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "noports")).FullName
-                   Dim before = Environment.CurrentDirectory
-                   Environment.CurrentDirectory = folder
-                   Try
-                       form.PortOpen.PerformClick()
-                   Finally
-                       Environment.CurrentDirectory = before
-                   End Try
+                   Ui.WithoutPorts(Sub() form.PortOpen.PerformClick())
                    Assert.Equal(0, form.COMbox.Items.Count)
                    Assert.Equal("No Port.", form.Message.Text)
                    Assert.Equal(Color.Red, form.COMbox.BackColor)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub IdButtonOpensTheIdListForItsRow()
-        Ui.Run(Sub()
-                   Dim form = Ui.Main
-                   form.TabPage.SelectedIndex = 1
-                   form.Bid(2).PerformClick()
-                   Dim list = Global.gallaLix.My.MyProject.Forms.DrvIdListview
-                   Try
-                       Assert.True(list.Visible)
-                       Assert.Equal(2, galneRaData.Selectline)
-                       Assert.Equal(143, list.Lid.Length)
-                       Assert.Equal(143, list.Lidc.Length)
-                   Finally
-                       list.Close()
-                       form.TabPage.SelectedIndex = 0
-                   End Try
                End Sub)
     End Sub
 

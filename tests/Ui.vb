@@ -134,6 +134,17 @@ Friend NotInheritable Class Ui
             End Sub)
     End Sub
 
+    ''' <summary>Runs body with the working folder an empty one, where no port is found.</summary>
+    Public Shared Sub WithoutPorts(ByVal body As Action)
+        Dim before = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "noports")).FullName
+        Try
+            body()
+        Finally
+            Environment.CurrentDirectory = before
+        End Try
+    End Sub
+
     ''' <summary>Runs two full cycles of the live monitor's three phases.</summary>
     Public Shared Sub Poll(ByVal form As iIIIview)
         For i = 1 To 6
