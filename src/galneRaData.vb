@@ -145,7 +145,7 @@ Public Class galneRaData
     Public Shared ticflg As Boolean
     Public Shared Phase As Integer
     Public Shared Sptime As Integer
-    Public Shared sw As New System.Diagnostics.Stopwatch()
+    Public Shared sw As System.Diagnostics.Stopwatch = System.Diagnostics.Stopwatch.StartNew()
     Public Shared swdat(2, 50) As Integer
     Public Shared sheetname2 As String
     Public Shared InsSheet As Integer

@@ -309,8 +309,8 @@ Partial Public Class iIIIview
     Public Sub Message_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Message.KeyPress
         If e.KeyChar = ControlChars.Cr Then
             ' These are hidden commands, run with Enter. "tse" shows tab page 7 and "time" shows
-            ' the stopwatch milliseconds. Any other text warns, clears the box and hides tab page
-            ' 7 again.
+            ' the milliseconds since the program started. Any other text warns, clears the box and
+            ' hides tab page 7 again.
             If Message.Text = "tse" Then
                 _tabPageManager.ChangeTabPageVisible(7, True)
             ElseIf Message.Text = "time" Then

@@ -54,7 +54,7 @@ Public Class StartTests
                    Ui.Type(form.Message, "tse", ChrW(13))
                    Assert.Equal(pages, form.TabPage.TabPages.Count)
                    Ui.Type(form.Message, "time", ChrW(13))
-                   Assert.True(IsNumeric(form.Message.Text))
+                   Assert.True(CLng(form.Message.Text) > 0)
                    Dim said = Ui.Answering(DialogResult.OK, Sub() Ui.Type(form.Message, "hello", ChrW(13)))
                    Assert.Equal({"Don't enter here."}, said)
                    Assert.Equal("", form.Message.Text)
