@@ -187,8 +187,8 @@ Friend Class ViewInitialize
     '------------------------------------------------------
     Public Shared Sub ViewInit()
         Dim I1 As Integer
-        ' Only lists 0 to 13 are cleared here.
-        For I1 = 0 To 13
+        ' Lists 0 to 15 are cleared here.
+        For I1 = 0 To 15
             iIIIview.CSel_P(I1).Items.Clear()
         Next
         ' Both branches add the same number of items in the same order, so a selected index means
