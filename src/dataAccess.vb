@@ -196,6 +196,7 @@ Public Class DataAccess
                 iIIIview.TicTimer.Enabled = False
             End If
             iIIIview.Message.Text = "DataGet Exception."
+            ComerrID = -88888
             DataGet = 0
             ComErr()
         End Try
@@ -217,16 +218,23 @@ Public Class DataAccess
         TempOK = True
         ' The limits are symmetric, so -32768 and -2147483648 are refused even though they fit the
         ' field.
-        If Id >= 1000 Then
-            If CLng(Data) > 2147483647 Or CLng(Data) < -2147483647 Then TempOK = False
-        Else
-            If CLng(Data) > 32767 Or CLng(Data) < -32767 Then TempOK = False
-        End If
+        Try
+            If Id >= 1000 Then
+                If CLng(Data) > 2147483647 Or CLng(Data) < -2147483647 Then TempOK = False
+            Else
+                If CLng(Data) > 32767 Or CLng(Data) < -32767 Then TempOK = False
+            End If
+        Catch ex As Exception
+            TempOK = False
+        End Try
         If TempOK = False Then
             MsgBox("Number is overflow. Prease retry.", MsgBoxStyle.Exclamation)
             ' On rejection, Data is overwritten with the value read back from the drive, using
             ' AxisNo as the device.
             Data = DataGet(AxisNo, Id)
+            If iIIIview.TicTimer.Enabled = False AndAlso OnLine = True Then
+                iIIIview.TicTimer.Enabled = True
+            End If
             Exit Sub
         End If
 
@@ -278,7 +286,7 @@ Public Class DataAccess
         End Try
         ' A short pause before the periodic timer resumes polling.
         Threading.Thread.Sleep(10)
-        If iIIIview.TicTimer.Enabled = False Then
+        If iIIIview.TicTimer.Enabled = False AndAlso OnLine = True Then
             iIIIview.TicTimer.Enabled = True
         End If
         Exit Sub
