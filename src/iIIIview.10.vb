@@ -218,6 +218,7 @@ Partial Public Class iIIIview
         Try
             DataDownload.FileName = "au9290.tscs"
             If DataDownload.ShowDialog <> Windows.Forms.DialogResult.OK Then
+                TicTimer.Enabled = True
                 Exit Sub
             End If
             DataSave.FileName = DataDownload.FileName
@@ -251,7 +252,8 @@ Partial Public Class iIIIview
                     MsgBox("Invalid Data.", MsgBoxStyle.Exclamation)
                     FileClose(1)
                     SaveDataview.Close()
-                    Exit Sub
+                    TicTimer.Enabled = True
+                    Exit Try
                 End If
                 DataAccess.DataSet(AxisNo, SDID, TempA)
                 ' The percentage is based on 60 steps, e.g. cnt 30 gives 50. The label shows it in
@@ -272,6 +274,7 @@ Partial Public Class iIIIview
             MsgBox("Data load is failed.", MsgBoxStyle.Exclamation)
             FileClose(1)
             SaveDataview.Close()
+            TicTimer.Enabled = True
         End Try
         ' Setting -1 and then the old index raises SelectedIndexChanged even though the tab does
         ' not change, so the page is redrawn with the loaded values.
@@ -300,6 +303,7 @@ Partial Public Class iIIIview
         DataSave.FileName = "au9290.tscs"
 
         If DataSave.ShowDialog <> Windows.Forms.DialogResult.OK Then
+            TicTimer.Enabled = True
             Exit Sub
         End If
         DataDownload.FileName = DataSave.FileName
@@ -339,6 +343,9 @@ Partial Public Class iIIIview
 
         Catch ex As Exception
             MsgBox("Data Save is failed.", MsgBoxStyle.Exclamation)
+            FileClose(1)
+            SaveDataview.Close()
+            TicTimer.Enabled = True
         End Try
     End Sub
 
@@ -378,6 +385,7 @@ Partial Public Class iIIIview
              MessageBoxDefaultButton.Button2)
 
         If Reply = DialogResult.No Then
+            TicTimer.Enabled = True
             Exit Sub
         End If
         ' Erase needs a second confirmation because it cannot be undone.
@@ -387,6 +395,7 @@ Partial Public Class iIIIview
              MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, _
              MessageBoxDefaultButton.Button2)
             If Reply2 = DialogResult.No Then
+                TicTimer.Enabled = True
                 Exit Sub
             End If
         End If
