@@ -192,6 +192,9 @@ Partial Public Class iIIIview
                     Tempflg = DataAccess.DataGet(AxisNo, 7)
                     ' Axis n owns CSel_P(6 + 4 * n) to CSel_P(9 + 4 * n) plus CSel_P(14 + n), so
                     ' axis 0 uses 6..9 and 14, and axis 1 uses 10..13 and 15.
+                    For i = 0 To 3
+                        tempPIO(i) = Int(Tempflg / 10 ^ i) Mod 10
+                    Next
                     For n = 0 To 1 'axisno
                         For i = 0 To 3 ' 1 = pio & mode
                             ' Splits ID 7 into decimal digits, units first: 1203 gives tempPIO =
