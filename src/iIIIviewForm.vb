@@ -30,9 +30,9 @@ Partial Public Class iIIIview
         End If
 
         Dim argvalue = &H40                 'OriginSearchStart&H40
-        ' Xor flips bit &H40 rather than setting it, so the stop handler clears it again with the
-        ' same Xor on a fresh read.
-        SvCmd = SvCmd Xor argvalue          ' SvCmd XOR &H40
+        ' Or sets bit &H40 whether or not it is already set, and the stop handler clears it again
+        ' with Xor on a fresh read.
+        SvCmd = SvCmd Or argvalue           ' SvCmd OR &H40
         DataAccess.DataSet(AxisNo, SvCmdID, CStr(SvCmd))   'Set SVCMD 'H40
         Originflg = True
     End Sub
@@ -111,7 +111,11 @@ Partial Public Class iIIIview
         BaseStepDeg2.BackColor = Color.GreenYellow
         If e.KeyChar = Chr(13) Then
             ' Enter converts a step angle in degrees to steps per turn. Example: 1.8 gives 360 /
-            ' 1.8 = 200. Non-numeric text makes CDbl throw.
+            ' 1.8 = 200. Non-numeric text is rejected before CDbl.
+            If Not IsNumeric(BaseStepDeg2.Text) Then
+                MsgBox("Invalid Data.", 48)
+                Exit Sub
+            End If
             Tdemo_S1(3).Text = (360 / CDbl(BaseStepDeg2.Text))
             ChangeDataset(Ldemo_S1, Tdemo_S1, 3)
             BaseStepDeg2.BackColor = Color.Beige
@@ -136,6 +140,10 @@ Partial Public Class iIIIview
         BaseStepDeg3.BackColor = Color.GreenYellow
         If e.KeyChar = Chr(13) Then
             ' Same degree-to-steps conversion as BaseStepDeg2, written to TMain_D row 2.
+            If Not IsNumeric(BaseStepDeg3.Text) Then
+                MsgBox("Invalid Data.", 48)
+                Exit Sub
+            End If
             TMain_D(2).Text = (360 / CDbl(BaseStepDeg3.Text))
             ChangeDataset(LMain_D, TMain_D, 2)
             BaseStepDeg3.BackColor = Color.Beige
@@ -509,7 +517,7 @@ Partial Public Class iIIIview
 
         If Not TempOK Then
             MsgBox("Number is overflow. Prease retry.", 48)
-            ChangeCancelDt(Selectline, sendid, senddtm)
+            ChangeCancelDt(chdt, sendid, senddtm)
             Exit Sub
         End If
 
