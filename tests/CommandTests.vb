@@ -53,6 +53,9 @@ Public Class CommandTests
                           Assert.True(form._CSvCmd_6.Visible)
                           form.OriginSearch.PerformClick()
                           Assert.Equal(&H41, Ui.Held(60))
+                          ' A second start keeps the search running.
+                          form.OriginSearch.PerformClick()
+                          Assert.Equal(&H41, Ui.Held(60))
                           form.OriginSearchStop.PerformClick()
                           Assert.Equal(0, Ui.Held(60))
                       Finally
@@ -100,7 +103,11 @@ Public Class CommandTests
                       Assert.Equal(0, Ui.Held(72))
                       Ui.Answering(DialogResult.Yes, Sub() form.HistoryLoad_Click(form.HistoryLoad, EventArgs.Empty))
                       Assert.Equal(1, Ui.Held(74))
-                      Dim said = Ui.Answering(DialogResult.Yes, Sub() form.HistoryClear.PerformClick())
+                      ' Answering No leaves the history and the monitor running.
+                      Dim said = Ui.Answering(DialogResult.No, Sub() form.HistoryClear.PerformClick())
+                      Assert.Equal(0, Ui.Held(72))
+                      Assert.True(form.TicTimer.Enabled)
+                      said = Ui.Answering(DialogResult.Yes, Sub() form.HistoryClear.PerformClick())
                       Assert.Equal(2, said.Count)
                       Assert.Equal(9, Ui.Held(72))
 

@@ -19,6 +19,12 @@ Public Class FileTests
                           Ui.Answering(DialogResult.OK, Sub() form.FLoadButton.PerformClick(), form.DataDownload, file)
                           Assert.Equal(123, Ui.Held(5))
                           Assert.False(Global.gallaLix.My.MyProject.Forms.SaveDataview.Visible)
+
+                          ' A value that is no number ends the load, and the monitor goes on.
+                          IO.File.WriteAllLines(file, {lines(0), """0005"",""         abc"",""x"""})
+                          Dim said = Ui.Answering(DialogResult.OK, Sub() form.FLoadButton.PerformClick(), form.DataDownload, file)
+                          Assert.Equal({"Invalid Data."}, said)
+                          Assert.True(form.TicTimer.Enabled)
                       Finally
                           IO.File.Delete(file)
                       End Try

@@ -33,6 +33,12 @@ Public Class ParameterTests
                           ' A base step angle in degrees is written as steps per turn.
                           Ui.Type(form.BaseStepDeg2, "0.9", ChrW(13))
                           Assert.Equal(400, Ui.Held(44))
+                          said = Ui.Answering(DialogResult.OK, Sub()
+                                                                   Ui.Type(form.BaseStepDeg2, "abc", ChrW(13))
+                                                                   Ui.Type(form.BaseStepDeg2, "0.001", ChrW(13))
+                                                               End Sub)
+                          Assert.Equal({"Invalid Data.", "Number is overflow. Prease retry."}, said)
+                          Assert.Equal("400", form.Tdemo_S1(3).Text)
                       Finally
                           form.ParamTab.SelectedIndex = 0
                       End Try
