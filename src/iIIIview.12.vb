@@ -190,17 +190,15 @@ Partial Public Class iIIIview
                     End If
                     '************ pio
                     Tempflg = DataAccess.DataGet(AxisNo, 7)
-                    ' Axis n owns CSel_P(6 + 4 * n) to CSel_P(9 + 4 * n) plus CSel_P(14 + n), so
-                    ' axis 0 uses 6..9 and 14, and axis 1 uses 10..13 and 15.
+                    ' Splits ID 7 into decimal digits, units first: 1203 gives tempPIO = 3, 0, 2,
+                    ' 1. The thousands digit tempPIO(3) decides which PIO controls are shown.
                     For i = 0 To 3
                         tempPIO(i) = Int(Tempflg / 10 ^ i) Mod 10
                     Next
+                    ' Axis n owns CSel_P(6 + 4 * n) to CSel_P(9 + 4 * n) plus CSel_P(14 + n), so
+                    ' axis 0 uses 6..9 and 14, and axis 1 uses 10..13 and 15.
                     For n = 0 To 1 'axisno
                         For i = 0 To 3 ' 1 = pio & mode
-                            ' Splits ID 7 into decimal digits, units first: 1203 gives tempPIO =
-                            ' 3, 0, 2, 1. The thousands digit tempPIO(3) decides which PIO
-                            ' controls are shown.
-                            tempPIO(i) = Int(Tempflg / 10 ^ i) Mod 10
                             CtrlArr.ComboItems(CSel_P(i + 6 + 4 * n), tempPIO(3 - i))
                             CtrlArr.ComboItems(CSel_P(14 + n), tempPIO(0))
                             If tempPIO(3) > 0 Then
