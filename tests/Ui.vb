@@ -33,6 +33,11 @@ Friend NotInheritable Class Ui
         loopThread.IsBackground = True
         loopThread.Start()
         ready.WaitOne()
+        ' The loop ends before the runner exits, so that no paint is cut off half way.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            invoker.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                            loopThread.Join(5000)
+                                                        End Sub
         Return invoker
     End Function
 
