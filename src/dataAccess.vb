@@ -47,7 +47,7 @@ Public Class DataAccess
                 ComTimer.StartTimer()
                 ' ComChk is set by the receive handler; cnt is reset above and the wait gives up
                 ' once it passes 100.
-                Do Until ComChk
+                Do Until Threading.Volatile.Read(ComChk)
                     If cnt > 100 Then
                         ComTimer.StopTimer()
                         ComOK = False
@@ -117,7 +117,7 @@ Public Class DataAccess
                 Me.SerialPort1.Write(Tx)
                 cnt = 0
                 ComTimer.StartTimer()
-                Do Until ComChk   'assciiコードの正否の返信待ち
+                Do Until Threading.Volatile.Read(ComChk)   'assciiコードの正否の返信待ち
                     If cnt > 100 Then
                         ComTimer.StopTimer()
                         ComOK = False
@@ -254,7 +254,7 @@ Public Class DataAccess
                 Me.SerialPort1.Write(Tx)
                 cnt = 0
                 ComTimer.StartTimer()
-                Do Until ComChk
+                Do Until Threading.Volatile.Read(ComChk)
                     If cnt > 100 Then
                         ComOK = False
                         ComNG = True
@@ -298,7 +298,8 @@ Public Class DataAccess
 
     ''' <summary>
     ''' Runs on the serial port's worker thread and ends the wait in the sending method by setting
-    ''' ComChk.
+    ''' ComChk, last, once the flags that the sending method reads next are set. What it shows on the
+    ''' form runs on the form's own thread (OnMainForm).
     ''' </summary>
     Public Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Try
@@ -309,16 +310,18 @@ Public Class DataAccess
                     Rxdat = Rxdat + Me.SerialPort1.ReadExisting()
                     LastCh = Asc(Microsoft.VisualBasic.Strings.Right(Rxdat, 1))
                     If LastCh = &H15 Then
-                        ComChk = True
                         OnLine = False
-                        iIIIview.Message.Text = "1:DataRecieve NAK."
-                        ComErr()
+                        OnMainForm(Sub()
+                                       iIIIview.Message.Text = "1:DataRecieve NAK."
+                                       ComErr()
+                                   End Sub)
+                        Threading.Volatile.Write(ComChk, True)
                     ElseIf LastCh = &H3 Then
                         ComTimer.StopTimer()
-                        ComChk = True
                         ComOK = True
                         ComNG = False
                         OnLine = True
+                        Threading.Volatile.Write(ComChk, True)
                     End If
                 Case 2
                     ' Only the latest piece is kept, and it must end in ACK or NAK.
@@ -328,30 +331,43 @@ Public Class DataAccess
                         ' ComOK is set on NAK as well, so DataSet stops without resending; ComNG
                         ' records the rejection.
                         ComOK = True
-                        ComChk = True
                         ComNG = True
-                        iIIIview.Message.Text = "2:DataRecieve NAK."
-                        ComErr()
+                        OnMainForm(Sub()
+                                       iIIIview.Message.Text = "2:DataRecieve NAK."
+                                       ComErr()
+                                   End Sub)
+                        Threading.Volatile.Write(ComChk, True)
                     ElseIf LastCh = &H6 Then
                         ComTimer.StopTimer()
                         ComOK = True
-                        ComChk = True
                         ComNG = False
                         OnLine = True
+                        Threading.Volatile.Write(ComChk, True)
                     Else
                         ComerrID = -100000
-                        iIIIview.Message.Text = "DataRecieve Exception2."
-                        ComErr()
+                        OnMainForm(Sub()
+                                       iIIIview.Message.Text = "DataRecieve Exception2."
+                                       ComErr()
+                                   End Sub)
                     End If
 
             End Select
         Catch ex As Exception
-            If iIIIview.TicTimer.Enabled = True Then
-                iIIIview.TicTimer.Enabled = False
-            End If
-            iIIIview.Message.Text = "DataRecieve Exception."
-            ComErr()
+            OnMainForm(Sub()
+                           If iIIIview.TicTimer.Enabled = True Then
+                               iIIIview.TicTimer.Enabled = False
+                           End If
+                           iIIIview.Message.Text = "DataRecieve Exception."
+                           ComErr()
+                       End Sub)
         End Try
+    End Sub
+    ''' <summary>
+    ''' Runs show on the main form's thread. On the port's thread the form's default instance would
+    ''' be a new, hidden form of that thread, and the shown form's controls can't be changed there.
+    ''' </summary>
+    Private Sub OnMainForm(ByVal show As MethodInvoker)
+        Application.OpenForms("iIIIview").BeginInvoke(show)
     End Sub
     ''' <summary>
     ''' The common failure path marks the link offline, stops polling, and shows the connect button

@@ -67,6 +67,52 @@ Public Class LinkTests
                        Ui.Access.SerialPort1.Close()
                        form.Message.Text = ""
                    End Try
+
+                   ' A drive that refuses a write: the NAK comes in on the port's thread and still
+                   ' reaches the main form, which goes offline.
+                   Dim drive = Refusing()
+                   Connect(form, "COM2")
+                   Assert.True(form.TicTimer.Enabled)
+                   Ui.Store(100, 7)
+                   drive.Join()
+                   Application.DoEvents()
+                   Assert.Equal("2:DataRecieve NAK.", form.Message.Text)
+                   Assert.False(form.ComButtun1.Checked)
+                   Assert.Equal(Color.Red, form.ComButtun1.BackColor)
+                   Assert.False(form.TicTimer.Enabled)
+                   Assert.False(galneRaData.OnLine)
+                   Assert.False(Ui.Access.SerialPort1.IsOpen)
+                   form.Message.Text = ""
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Plays a drive at COM2's far end that answers each read with 0 and refuses the first write
+    ''' with NAK, then stops; the returned thread ends then, or after 5 s without a frame. Requests
+    ''' left unanswered by the earlier cases are dropped first.
+    ''' </summary>
+    Private Shared Function Refusing() As Threading.Thread
+        Dim drive As New IO.Ports.SerialPort("silent") With {.ReadTimeout = 5000}
+        drive.Open()
+        drive.DiscardInBuffer()
+        Dim plays As New Threading.Thread(Sub()
+                                              Try
+                                                  Do
+                                                      Dim frame = drive.ReadTo(Chr(3))
+                                                      Dim payload = frame.Substring(frame.IndexOf(Chr(2)) + 1, frame.Length - frame.IndexOf(Chr(2)) - 5)
+                                                      If payload.StartsWith("2") Then
+                                                          drive.Write(Chr(&H15))
+                                                          Exit Do
+                                                      End If
+                                                      Dim data = "1" & payload.Substring(1, 4) & ",0000;"
+                                                      drive.Write(Chr(2) & data & DataAccess.CheckSum(data) & Chr(3))
+                                                  Loop
+                                              Catch ex As TimeoutException
+                                              Finally
+                                                  drive.Close()
+                                              End Try
+                                          End Sub)
+        plays.Start()
+        Return plays
+    End Function
 End Class
