@@ -299,7 +299,7 @@ Public Class DataAccess
     ''' <summary>
     ''' Runs on the serial port's worker thread and ends the wait in the sending method by setting
     ''' ComChk, last, once the flags that the sending method reads next are set. What it shows on the
-    ''' form runs on the form's own thread (OnMainForm).
+    ''' form runs on the form's own thread (ComErrOnMainForm).
     ''' </summary>
     Public Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Try
@@ -311,10 +311,7 @@ Public Class DataAccess
                     LastCh = Asc(Microsoft.VisualBasic.Strings.Right(Rxdat, 1))
                     If LastCh = &H15 Then
                         OnLine = False
-                        OnMainForm(Sub()
-                                       iIIIview.Message.Text = "1:DataRecieve NAK."
-                                       ComErr()
-                                   End Sub)
+                        ComErrOnMainForm("1:DataRecieve NAK.")
                         Threading.Volatile.Write(ComChk, True)
                     ElseIf LastCh = &H3 Then
                         ComTimer.StopTimer()
@@ -332,10 +329,7 @@ Public Class DataAccess
                         ' records the rejection.
                         ComOK = True
                         ComNG = True
-                        OnMainForm(Sub()
-                                       iIIIview.Message.Text = "2:DataRecieve NAK."
-                                       ComErr()
-                                   End Sub)
+                        ComErrOnMainForm("2:DataRecieve NAK.")
                         Threading.Volatile.Write(ComChk, True)
                     ElseIf LastCh = &H6 Then
                         ComTimer.StopTimer()
@@ -345,29 +339,24 @@ Public Class DataAccess
                         Threading.Volatile.Write(ComChk, True)
                     Else
                         ComerrID = -100000
-                        OnMainForm(Sub()
-                                       iIIIview.Message.Text = "DataRecieve Exception2."
-                                       ComErr()
-                                   End Sub)
+                        ComErrOnMainForm("DataRecieve Exception2.")
                     End If
 
             End Select
         Catch ex As Exception
-            OnMainForm(Sub()
-                           If iIIIview.TicTimer.Enabled = True Then
-                               iIIIview.TicTimer.Enabled = False
-                           End If
-                           iIIIview.Message.Text = "DataRecieve Exception."
-                           ComErr()
-                       End Sub)
+            ComErrOnMainForm("DataRecieve Exception.")
         End Try
     End Sub
     ''' <summary>
-    ''' Runs show on the main form's thread. On the port's thread the form's default instance would
-    ''' be a new, hidden form of that thread, and the shown form's controls can't be changed there.
+    ''' Shows text in Message and runs ComErr (which also stops polling) on the main form's thread.
+    ''' On the port's thread the form's default instance would be a new, hidden form of that thread,
+    ''' and the shown form's controls can't be changed there.
     ''' </summary>
-    Private Sub OnMainForm(ByVal show As MethodInvoker)
-        Application.OpenForms("iIIIview").BeginInvoke(show)
+    Private Sub ComErrOnMainForm(ByVal text As String)
+        Application.OpenForms("iIIIview").BeginInvoke(New MethodInvoker(Sub()
+                                                                            iIIIview.Message.Text = text
+                                                                            ComErr()
+                                                                        End Sub))
     End Sub
     ''' <summary>
     ''' The common failure path marks the link offline, stops polling, and shows the connect button

@@ -99,12 +99,12 @@ Public Class LinkTests
                                               Try
                                                   Do
                                                       Dim frame = drive.ReadTo(Chr(3))
-                                                      Dim payload = frame.Substring(frame.IndexOf(Chr(2)) + 1, frame.Length - frame.IndexOf(Chr(2)) - 5)
-                                                      If payload.StartsWith("2") Then
+                                                      Dim request = frame.Substring(frame.IndexOf(Chr(2)) + 1)
+                                                      If request.StartsWith("2") Then
                                                           drive.Write(Chr(&H15))
                                                           Exit Do
                                                       End If
-                                                      Dim data = "1" & payload.Substring(1, 4) & ",0000;"
+                                                      Dim data = "1" & request.Substring(1, 4) & ",0000;"
                                                       drive.Write(Chr(2) & data & DataAccess.CheckSum(data) & Chr(3))
                                                   Loop
                                               Catch ex As TimeoutException
